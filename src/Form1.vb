@@ -18,7 +18,7 @@ Public Class Form1
                 ' The timer starts after MsgBox, so time spent closing the box is not counted.
                 ' Only the Ping call is timed.
                 timer.Start()
-                My.Computer.Network.Ping("172.217.19.227")
+                My.Computer.Network.Ping(My.Settings.Oceanic)
                 timer.Stop()
                 Return timer.Elapsed.ToString
             Catch ex As Exception
@@ -27,28 +27,28 @@ Public Class Form1
         ElseIf ComboBox1.Text = "America" Then
             MsgBox("Starting Test For America")
             timer.Start()
-            My.Computer.Network.Ping("216.58.216.206")
+            My.Computer.Network.Ping(My.Settings.America)
             timer.Stop()
             Return timer.Elapsed.ToString
 
         ElseIf ComboBox1.Text = "United Kingdom" Then
             MsgBox("Starting Test For United Kingdom")
             timer.Start()
-            My.Computer.Network.Ping("216.58.210.3")
+            My.Computer.Network.Ping(My.Settings.UnitedKingdom)
             timer.Stop()
             Return timer.Elapsed.ToString
 
         ElseIf ComboBox1.Text = "Netherlands" Then
             MsgBox("Starting Test For Netherlands")
             timer.Start()
-            My.Computer.Network.Ping("216.58.210.3")
+            My.Computer.Network.Ping(My.Settings.Netherlands)
             timer.Stop()
             Return timer.Elapsed.ToString
 
         ElseIf ComboBox1.Text = "Asia" Then
             MsgBox("Starting Test For Asia")
             timer.Start()
-            My.Computer.Network.Ping("172.217.16.195")
+            My.Computer.Network.Ping(My.Settings.Asia)
             timer.Stop()
             Return timer.Elapsed.ToString
 

@@ -43,6 +43,51 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("172.217.19.227")>  _
+        Public ReadOnly Property Oceanic() As String
+            Get
+                Return CType(Me("Oceanic"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("216.58.216.206")>  _
+        Public ReadOnly Property America() As String
+            Get
+                Return CType(Me("America"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("216.58.210.3")>  _
+        Public ReadOnly Property UnitedKingdom() As String
+            Get
+                Return CType(Me("UnitedKingdom"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("216.58.210.3")>  _
+        Public ReadOnly Property Netherlands() As String
+            Get
+                Return CType(Me("Netherlands"),String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("172.217.16.195")>  _
+        Public ReadOnly Property Asia() As String
+            Get
+                Return CType(Me("Asia"),String)
+            End Get
+        End Property
     End Class
 End Namespace
 
