@@ -18,39 +18,66 @@ Public Class Form1
                 ' The timer starts after MsgBox, so time spent closing the box is not counted.
                 ' Only the Ping call is timed.
                 timer.Start()
-                My.Computer.Network.Ping(My.Settings.Oceanic)
-                timer.Stop()
-                Return timer.Elapsed.ToString
+                If My.Computer.Network.Ping(My.Settings.Oceanic) Then
+                    timer.Stop()
+                    Return timer.Elapsed.ToString
+                End If
+                MsgBox("No Response From Oceanic")
             Catch ex As Exception
+                MsgBox(ex.Message)
             End Try
 
         ElseIf ComboBox1.Text = "America" Then
             MsgBox("Starting Test For America")
-            timer.Start()
-            My.Computer.Network.Ping(My.Settings.America)
-            timer.Stop()
-            Return timer.Elapsed.ToString
+            Try
+                timer.Start()
+                If My.Computer.Network.Ping(My.Settings.America) Then
+                    timer.Stop()
+                    Return timer.Elapsed.ToString
+                End If
+                MsgBox("No Response From America")
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         ElseIf ComboBox1.Text = "United Kingdom" Then
             MsgBox("Starting Test For United Kingdom")
-            timer.Start()
-            My.Computer.Network.Ping(My.Settings.UnitedKingdom)
-            timer.Stop()
-            Return timer.Elapsed.ToString
+            Try
+                timer.Start()
+                If My.Computer.Network.Ping(My.Settings.UnitedKingdom) Then
+                    timer.Stop()
+                    Return timer.Elapsed.ToString
+                End If
+                MsgBox("No Response From United Kingdom")
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         ElseIf ComboBox1.Text = "Netherlands" Then
             MsgBox("Starting Test For Netherlands")
-            timer.Start()
-            My.Computer.Network.Ping(My.Settings.Netherlands)
-            timer.Stop()
-            Return timer.Elapsed.ToString
+            Try
+                timer.Start()
+                If My.Computer.Network.Ping(My.Settings.Netherlands) Then
+                    timer.Stop()
+                    Return timer.Elapsed.ToString
+                End If
+                MsgBox("No Response From Netherlands")
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         ElseIf ComboBox1.Text = "Asia" Then
             MsgBox("Starting Test For Asia")
-            timer.Start()
-            My.Computer.Network.Ping(My.Settings.Asia)
-            timer.Stop()
-            Return timer.Elapsed.ToString
+            Try
+                timer.Start()
+                If My.Computer.Network.Ping(My.Settings.Asia) Then
+                    timer.Stop()
+                    Return timer.Elapsed.ToString
+                End If
+                MsgBox("No Response From Asia")
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            End Try
 
         Else
             MsgBox("Please Please Select A Server")

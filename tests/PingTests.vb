@@ -37,7 +37,16 @@ Public Class PingTests
     End Sub
 
     <Fact>
-    Public Sub OceanicPingThatFailsIsCaughtAndLeavesOnlyThePrefix()
-        Assert.Equal({"Response From Server In "}, PingFromTheForm("Oceanic", Enumerable.Repeat("nohost.invalid", 5).ToArray()))
+    Public Sub APingThatFailsIsCaughtInEachRegionAndLeavesOnlyThePrefix()
+        For Each region In Regions
+            Assert.Equal({"Response From Server In "}, PingFromTheForm(region, Enumerable.Repeat("nohost.invalid", 5).ToArray()))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AServerThatDoesNotAnswerShowsNoTimeInEachRegion()
+        For Each region In Regions
+            Assert.Equal({"Response From Server In "}, PingFromTheForm(region, Enumerable.Repeat("198.51.100.1", 5).ToArray()))
+        Next
     End Sub
 End Class
