@@ -3,7 +3,7 @@ Public Class PingTests
     Private Shared ReadOnly Regions As String() = {"Oceanic", "America", "United Kingdom", "Netherlands", "Asia"}
 
     ' Points the five regions at the given addresses, types the region into the shown form, clicks Ping,
-    ' closes the "Starting Test For ..." box once it opens and returns what the list then holds.
+    ' closes each box that opens ("Starting Test For ...", then any failure) and returns what the list then holds.
     Private Shared Function PingFromTheForm(region As String, addresses As String()) As String()
         For i = 0 To 4
             Global.PingMe.My.MySettings.Default(Settings(i)) = addresses(i)
